@@ -1,0 +1,64 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolTips As System.Windows.Forms.ToolTip
+    Friend WithEvents Panel31 As System.Windows.Forms.Panel
+    Friend WithEvents PO15tb As System.Windows.Forms.Label
+    Friend WithEvents P15FStb As System.Windows.Forms.Label
+    Friend WithEvents P15O2tb As System.Windows.Forms.Label
+    Friend WithEvents P15O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel30 As System.Windows.Forms.Panel
+    Friend WithEvents PO14tb As System.Windows.Forms.Label
+    Friend WithEvents P14FStb As System.Windows.Forms.Label
+    Friend WithEvents P14O2tb As System.Windows.Forms.Label
+    Friend WithEvents P14O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel29 As System.Windows.Forms.Panel
+    Friend WithEvents PO13tb As System.Windows.Forms.Label
+    Friend WithEvents P13FStb As System.Windows.Forms.Label
+    Friend WithEvents P13O2tb As System.Windows.Forms.Label
+    Friend WithEvents P13O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel28 As System.Windows.Forms.Panel
+    Friend WithEvents PO12tb As System.Windows.Forms.Label
+    Friend WithEvents P12FStb As System.Windows.Forms.Label
+    Friend WithEvents P12O2tb As System.Windows.Forms.Label
+    Friend WithEvents P12O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel27 As System.Windows.Forms.Panel
+    Friend WithEvents PO11tb As System.Windows.Forms.Label
+    Friend WithEvents P11FStb As System.Windows.Forms.Label
+    Friend WithEvents P11O2tb As System.Windows.Forms.Label
+    Friend WithEvents P11O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel26 As System.Windows.Forms.Panel
+    Friend WithEvents PO10tb As System.Windows.Forms.Label
+    Friend WithEvents P10FStb As System.Windows.Forms.Label
+    Friend WithEvents P10O2tb As System.Windows.Forms.Label
+    Friend WithEvents P10O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel25 As System.Windows.Forms.Panel
+    Friend WithEvents PO9tb As System.Windows.Forms.Label
+    Friend WithEvents P9FStb As System.Windows.Forms.Label
+    Friend WithEvents P9O2tb As System.Windows.Forms.Label
+    Friend WithEvents P9O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel24 As System.Windows.Forms.Panel
+    Friend WithEvents PO8tb As System.Windows.Forms.Label
+    Friend WithEvents P8FStb As System.Windows.Forms.Label
+    Friend WithEvents P8O2tb As System.Windows.Forms.Label
+    Friend WithEvents P8O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel23 As System.Windows.Forms.Panel
+    Friend WithEvents PO7tb As System.Windows.Forms.Label
+    Friend WithEvents P7FStb As System.Windows.Forms.Label
+    Friend WithEvents P7O2tb As System.Windows.Forms.Label
+    Friend WithEvents P7O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel22 As System.Windows.Forms.Panel
+    Friend WithEvents PO6tb As System.Windows.Forms.Label
+    Friend WithEvents P6FStb As System.Windows.Forms.Label
+    Friend WithEvents P6O2tb As System.Windows.Forms.Label
+    Friend WithEvents P6O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel21 As System.Windows.Forms.Panel
+    Friend WithEvents PO5tb As System.Windows.Forms.Label
+    Friend WithEvents P5FStb As System.Windows.Forms.Label
+    Friend WithEvents P5O2tb As System.Windows.Forms.Label
+    Friend WithEvents P5O1tb As System.Windows.Forms.Label
+    Friend WithEvents Panel20 As System.Windows.Forms.Panel
+    Friend WithEvents PO4tb As System.Windows.Forms.Label
+    Friend WithEvents P4FStb As System.Windows.Forms.Label
+
+End Class
