@@ -8,9 +8,6 @@ Partial Public Class Main
 
 #Region "Constants"
 
-    Const FSInms4 As Integer = &H30
-    Const SecOut2ms4 As Integer = &H50
-    Const Switchms4 As Integer = &HF0
 #End Region
 
 

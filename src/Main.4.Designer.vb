@@ -242,7 +242,7 @@ Partial Class Main
         '
         Me.GroupBox9.Controls.Add(Me.FSbt)
         Me.GroupBox9.ForeColor = System.Drawing.Color.Yellow
-        Me.GroupBox9.Location = New System.Drawing.Point(185, 128)
+        Me.GroupBox9.Location = New System.Drawing.Point(12, 128)
         Me.GroupBox9.Name = "GroupBox9"
         Me.GroupBox9.Size = New System.Drawing.Size(73, 40)
         Me.GroupBox9.TabIndex = 45
@@ -254,7 +254,7 @@ Partial Class Main
         Me.FSbt.BackColor = System.Drawing.Color.Silver
         Me.FSbt.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.FSbt.ForeColor = System.Drawing.Color.Yellow
-        Me.FSbt.Location = New System.Drawing.Point(185, 16)
+        Me.FSbt.Location = New System.Drawing.Point(12, 16)
         Me.FSbt.Name = "FSbt"
         Me.FSbt.Size = New System.Drawing.Size(45, 17)
         Me.FSbt.TabIndex = 5
@@ -906,7 +906,7 @@ Partial Class Main
         Me.Secondarygb.Controls.Add(Me.S1pn)
         Me.Secondarygb.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Secondarygb.ForeColor = System.Drawing.Color.Yellow
-        Me.Secondarygb.Location = New System.Drawing.Point(185, 413)
+        Me.Secondarygb.Location = New System.Drawing.Point(12, 413)
         Me.Secondarygb.Name = "Secondarygb"
         Me.Secondarygb.Size = New System.Drawing.Size(896, 380)
         Me.Secondarygb.TabIndex = 9

@@ -234,29 +234,42 @@ Partial Public Class Main
     Const ChannelIndex As Integer = 9
     'As all of the servo input data is managed in byte + LSB arrays due to the fact that the 180 byte array write is used as default, these const's are needed to separate the offset within these byte arrays
     Const PrimInIndex As Integer = 10
+    Const PrimInPerCentIndex As Integer = 11
     ''' <summary>
     ''' Each value field is two bytes, value then LSB, which is why the primary and secondary
     ''' offsets step by 2. For example, PrimInIndex 10 covers bytes 10 and 11, and PrimInProcIndex
     ''' starts at 12.
     ''' </summary>
     Const PrimInProcIndex As Integer = 12
+    Const PrimInProcPerCentIndex As Integer = 13
     Const SecInIndex As Integer = 14
+    Const SecInPerCentIndex As Integer = 15
     Const SecInProcIndex As Integer = 16
+    Const SecInProcPerCentIndex As Integer = 17
     Const PrimOutIndex As Integer = 18
+    Const PrimOutPerCentIndex As Integer = 19
     Const SecOutIndex As Integer = 20
+    Const SecOutPerCentIndex As Integer = 21
     ''' <summary>
     ''' PWMChannelIndex is a single byte at 22. That shifts the PWM value fields onto odd offsets
     ''' (23, 25, 27), so they cannot be computed from the even-step pattern above.
     ''' </summary>
     Const PWMChannelIndex As Integer = 22
     Const PWMInIndex As Integer = 23
+    Const PWMInPerCentIndex As Integer = 24
     Const PWMInProcIndex As Integer = 25
+    Const PWMInProcPerCentIndex As Integer = 26
     Const PWMOutIndex As Integer = 27
+    Const PWMOutPerCentIndex As Integer = 28
     ''' <summary>
     ''' OPSignalStatusIndex is the highest offset declared here. Any CommsMsg buffer parsed with
     ''' these constants must reach at least index 29.
     ''' </summary>
     Const OPSignalStatusIndex As Integer = 29
+    ' Channel counts and the RC switch bit of status byte 7, as PutCyclicMsg reads them.
+    Const NumServos As Integer = 16
+    Const NumPWMIChannels As Integer = 4
+    Const MASK_SWITCH_ON As Integer = &H1
 
     'Const variable that defines percentage sign LSB display in form
     Const PercLSB As Integer = 64
