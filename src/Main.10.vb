@@ -247,8 +247,11 @@ Partial Public Class Main
                 errtxt = "Insufficent Config data in input file"
                 err = True
             End If
+            If err Then
+                MsgBox(errtxt, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "File Read")
+            End If
         Catch ex As Exception
-            MsgBox("Error writing file: " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "File Write")
+            MsgBox("Error reading file: " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "File Read")
         End Try
     End Sub
 

@@ -468,7 +468,7 @@ Partial Public Class Main
          ConfigData(i) = Message(i + 2)
          ' The mismatch flag is worked out for every reply but only used when the reply follows a
          ' write, where it serves as a readback check.
-         If (ConfigData(i) <> ConfigDataWritten(i)) Then
+         If (ConfigData(i) <> (ConfigDataWritten(i) And 255)) Then
             Error1 = True
          End If
       Next i
