@@ -473,7 +473,9 @@ Partial Public Class Main
          End If
       Next i
       ' After a write, the parameters and display stay as the user edited them. Only a plain read
-      ' reloads them from ConfigData.
+      ' reloads them from ConfigData. The controls it sets mark the data modified, so that is
+      ' cleared before the result is shown (clearing it empties ConfigAccesslb).
+      SetDataModified(False)
       If ConfigWriteInProgress Then
          If Error1 Then
             ConfigAccesslb.Text = "Write Error"
@@ -481,9 +483,10 @@ Partial Public Class Main
             ConfigAccesslb.Text = "Write OK"
          End If
       Else
-         ConfigAccesslb.Text = "Read OK"
          UpdateParamsFromConfig()
          UpdateParamDisplay()
+         SetDataModified(False)
+         ConfigAccesslb.Text = "Read OK"
       End If
       ' Stopping the timer here keeps MemReqTimer_Tick from reporting a timeout for a reply that
       ' did arrive.
@@ -491,7 +494,6 @@ Partial Public Class Main
       ConfigRead = True
       ConfigWriteInProgress = False
       ReadConfigBtn.BackColor = Color.Gray
-      SetDataModified(False)
    End Sub
 
 
