@@ -132,6 +132,9 @@ Partial Public Class Main
         ' the high nibble. For example, &H53 gives channel 3 in group &H50, which goes to PutSOP2.
         Channel = SelectingSignalSource And &HF
         source = SelectingSignalSource And &HF0
+        ' Selection mode always ends after one button, whether or not a group matched. It ends
+        ' first, so that a status message the group sets stays on the status line.
+        SetSelectingSignal(False)
         Select Case source
             Case &H0
                 PutPOP1(Channel, ButtonSignalSource)
@@ -151,13 +154,11 @@ Partial Public Class Main
             Case &H90
                 PutPwmOP2(Channel, ButtonSignalSource)
                 SetDataModified(True)
-            ' A group not listed here changes nothing, but selection mode still ends below.
+            ' A group not listed here changes nothing, but selection mode has still ended.
             Case &HF0
                 PutRCSwIPSource(Channel, ButtonSignalSource)
                 SetDataModified(True)
         End Select
-        ' Selection mode always ends after one button, whether or not a group matched.
-        SetSelectingSignal(False)
     End Sub
 
     Private Sub WriteFile(ByVal Filename As String)
