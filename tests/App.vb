@@ -94,15 +94,39 @@ Public Class App
         Click(Name)
     End Sub
 
-    ' Clicks Save or Load, whose file dialog then gets Path.
-    Public Shared Sub ChooseFile(ByVal Name As String, ByVal Path As String)
+    ' Clicks Save or Load, whose file dialog then gets Path; returns the text of a message box
+    ' that the click then shows (and closes), or Nothing.
+    Public Shared Function ChooseFile(ByVal Name As String, ByVal Path As String) As String
+        Dim Message As String = Nothing
+        Dim Watch As System.Windows.Forms.Timer = Nothing
         OnDialog(Sub(f)
                      For Each c As Control In AllControls(f)
                          If TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown Then c.Text = Path
                      Next
+                     Watch = OnDialog(Sub(m)
+                                          Message = MessageText(m)
+                                          PressButton(m, "OK")
+                                      End Sub)
                      PressButton(f, If(Name = "Savecb", "Save", "Open"))
                  End Sub)
         Click(Name)
+        UI(Sub() Watch.Dispose())
+        Return Message
+    End Function
+
+    Public Shared Sub Check(ByVal Name As String, ByVal Value As Boolean)
+        Dim c As Control = Find(Name)
+        UI(Sub() CallByName(c, "Checked", CallType.Let, Value))
+    End Sub
+
+    Public Shared Function Checked(ByVal Name As String) As Boolean
+        Dim c As Control = Find(Name)
+        Return UI(Function() CallByName(c, "Checked", CallType.Get))
+    End Function
+
+    Public Shared Sub SetIndex(ByVal Name As String, ByVal Index As Integer)
+        Dim c As ComboBox = Find(Name)
+        UI(Sub() c.SelectedIndex = Index)
     End Sub
 
     Public Shared Sub PressButton(ByVal Dialog As Form, ByVal ButtonText As String)
@@ -130,21 +154,22 @@ Public Class App
 
     ' Arms a UI timer that hands the next dialog to open (a form other than the program's two
     ' windows) to Handler; the action that opens it comes after this.
-    Public Shared Sub OnDialog(ByVal Handler As Action(Of Form))
-        UI(Sub()
-               Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
-               AddHandler t.Tick, Sub()
-                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                                          If f.Visible AndAlso f.Name <> "Main" AndAlso f.Name <> "CommsLink" Then
-                                              t.Dispose()
-                                              Handler(f)
-                                              Exit For
-                                          End If
-                                      Next
-                                  End Sub
-               t.Start()
-           End Sub)
-    End Sub
+    Public Shared Function OnDialog(ByVal Handler As Action(Of Form)) As System.Windows.Forms.Timer
+        Return UI(Function()
+                      Dim t As New System.Windows.Forms.Timer With {.Interval = 100}
+                      AddHandler t.Tick, Sub()
+                                             For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
+                                                 If f.Visible AndAlso f.Name <> "Main" AndAlso f.Name <> "CommsLink" Then
+                                                     t.Dispose()
+                                                     Handler(f)
+                                                     Exit For
+                                                 End If
+                                             Next
+                                         End Sub
+                      t.Start()
+                      Return t
+                  End Function)
+    End Function
 
     Public Shared Iterator Function AllControls(ByVal Parent As Control) As IEnumerable(Of Control)
         For Each c As Control In Parent.Controls
