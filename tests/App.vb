@@ -29,11 +29,13 @@ Public Class App
             If Now > Limit Then Throw New TimeoutException("The main window did not open.")
             Thread.Sleep(50)
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
-                If f.Name = "Main" AndAlso f.IsHandleCreated AndAlso Not Known.Contains(f) Then MainWindow = f
+                ' Invoke runs the call on the calling thread until the window knows its own thread.
+                If f.Name = "Main" AndAlso f.InvokeRequired AndAlso Not Known.Contains(f) Then MainWindow = f
             Next
         Loop
-        ' Main_Load ends by hiding the init box.
-        WaitFor(Function() Not MainWindow.Controls("InitBox").Visible, 30)
+        ' Main_Load sets the status line last of all but the tool tips and the port search; an
+        ' invoke may run while it is still at work.
+        WaitFor(Function() MainWindow.Controls.Find("Statustb", True)(0).Text = "Welcome", 30)
     End Sub
 
     ' File > Exit; returns once the program's entry point has returned.

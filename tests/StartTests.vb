@@ -28,8 +28,11 @@ Public Class StartTests
 
     <Fact>
     Public Sub ExitClosesBothWindows()
-        Dim CommsLink As Form = App.UI(Function() Application.OpenForms("CommsLink"))
         Dim MainForm As Form = App.MainForm
+        Dim Menu As MenuStrip = App.Find("MenuStrip1")
+        App.UI(Sub() CType(Menu.Items(1), ToolStripMenuItem).DropDownItems("CommsLinkToolStripMenuItem").PerformClick())
+        Dim CommsLink As Form = App.UI(Function() Application.OpenForms.Cast(Of Form).Last(Function(f) f.Name = "CommsLink"))
+        Assert.True(CommsLink.Visible)
         Assert.True(App.Quit())
         Assert.True(MainForm.IsDisposed)
         Assert.False(CommsLink.Visible)
