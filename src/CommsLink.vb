@@ -24,7 +24,6 @@ Public Class CommsLink
     Dim TryStart As DateTime
     Dim LastFrameTime As DateTime
     Dim RxBuffer As New List(Of Byte)
-    Dim FillingList As Boolean
 
     ''' <summary>
     ''' Searches the first MaxPorts serial ports, in turn and round again, for the unit.
@@ -59,10 +58,8 @@ Public Class CommsLink
             If Names.Length > MaxPorts Then ReDim Preserve Names(MaxPorts - 1)
             PortNames = Names
             PortIndex = 0
-            FillingList = True
             Portslb.Items.Clear()
             Portslb.Items.AddRange(PortNames)
-            FillingList = False
         End If
         Do While PortIndex < PortNames.Length
             If OpenPort(PortNames(PortIndex)) Then Exit Do
@@ -179,7 +176,8 @@ Public Class CommsLink
     ''' Picking a port in the list opens that one; it is kept once the unit answers on it.
     ''' </summary>
     Private Sub Portslb_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Portslb.SelectedIndexChanged
-        If FillingList Or Portslb.SelectedIndex < 0 Then Exit Sub
+        ' Refilling the list clears the selection first, which this passes over.
+        If Portslb.SelectedIndex < 0 Then Exit Sub
         ClosePort()
         Searching = True
         TryStart = Now
