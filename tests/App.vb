@@ -1,4 +1,3 @@
-Imports System.IO.Ports
 Imports System.Reflection
 Imports System.Threading
 
@@ -130,6 +129,11 @@ Public Class App
         Dim c As ComboBox = Find(Name)
         UI(Sub() c.SelectedIndex = Index)
     End Sub
+
+    Public Shared Function SelectedIndex(ByVal Name As String) As Integer
+        Dim c As ComboBox = Find(Name)
+        Return UI(Function() c.SelectedIndex)
+    End Function
 
     Public Shared Sub PressButton(ByVal Dialog As Form, ByVal ButtonText As String)
         For Each c As Control In AllControls(Dialog)

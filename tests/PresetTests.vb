@@ -85,7 +85,7 @@ Public Class PresetTests
                      {"PWMI4rb", "PWMO2400rb", "PWMO150rb", "PWMO850rb", "NullO7601cb", "NullO7602cb", "NullO7608cb",
                       "PDSM2048cb", "SDSM2048cb" , "pwm1520rb", "PO2Swcb", "PO1Swcb", "PO16Swcb"}.Select(AddressOf App.Checked).ToArray())
         Assert.True(App.Checked("SO2Swcb") And App.Checked("Pwm7Swcb"))
-        Assert.Equal({1, 2}, {App.UI(Function() CType(App.Find("Primarycb"), ComboBox).SelectedIndex), App.UI(Function() CType(App.Find("Secondarycb"), ComboBox).SelectedIndex)})
+        Assert.Equal({1, 2}, {App.SelectedIndex("Primarycb"), App.SelectedIndex("Secondarycb")})
         Assert.Equal({"S:16-P", "*Undef*", "R:04-P", "R:04", "F/Safe", "P:12-P"},
                      {"P1O1tb", "P1O2tb", "S16O2tb", "pwm1O1tb", "pwm8O2tb", "RCSw1IPMaptb"}.Select(AddressOf App.Text).ToArray())
         Assert.Equal({"255", "1", "63", "-127%", "Hold", "127%"},

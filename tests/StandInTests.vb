@@ -49,35 +49,27 @@ Public Class StandInTests
 
     <Fact>
     Public Sub OptionsMarkTheDataModifiedAndGoIntoTheWrite()
-        Dim Options As New Dictionary(Of String, Action(Of Control)) From {
-            {"PO3Swcb", Sub(c) CType(c, CheckBox).Checked = True},
-            {"SO4Swcb", Sub(c) CType(c, CheckBox).Checked = True},
-            {"Pwm5Swcb", Sub(c) CType(c, CheckBox).Checked = True},
-            {"PWMO2400rb", Sub(c) CType(c, RadioButton).Checked = True},
-            {"PWMO6400rb", Sub(c) CType(c, RadioButton).Checked = True},
-            {"PDSM2048cb", Sub(c) CType(c, CheckBox).Checked = False},
-            {"pwm1520rb", Sub(c) CType(c, RadioButton).Checked = True},
-            {"NullO7603cb", Sub(c) CType(c, CheckBox).Checked = True},
-            {"Secondarycb", Sub(c) CType(c, ComboBox).SelectedIndex = 3},
-            {"Primarycb", Sub(c) CType(c, ComboBox).SelectedIndex = 1}}
+        Dim Checks As New Dictionary(Of String, Boolean) From {
+            {"PO3Swcb", True}, {"SO4Swcb", True}, {"Pwm5Swcb", True}, {"PWMO2400rb", True},
+            {"PWMO6400rb", True}, {"PDSM2048cb", False}, {"pwm1520rb", True}, {"NullO7603cb", True}}
+        Dim Indexes As New Dictionary(Of String, Integer) From {{"Secondarycb", 3}, {"Primarycb", 1}}
+        Dim Changes = Checks.Select(Function(c) CType(Sub() App.Check(c.Key, c.Value), Action)).Concat(
+            Indexes.Select(Function(i) CType(Sub() App.SetIndex(i.Key, i.Value), Action)))
         Using New StandIn()
             ' From the stand-in's zeros: PWM 1-4 inputs, DSM 2048 on, 1500us, SBUS.
             App.Click("ReadConfigBtn")
             Assert.True(App.WaitFor(Function() App.Text("ConfigAccesslb") = "Read OK"))
-            For Each o In Options
-                Dim c As Control = App.Find(o.Key)
-                App.UI(Sub() o.Value.Invoke(c))
+            For Each Change In Changes
+                Change()
                 Assert.Equal("** Data Modified **", App.Text("ConfigAccesslb"))
                 App.Click("WriteConfigbtn")
                 Assert.True(App.WaitFor(Function() App.Text("ConfigAccesslb") = "Write OK"))
             Next
             Assert.Equal("Note: only 14 channels transmitted for Spektrum.", App.Text("Statustb"))
-            App.Enter("PI3Ptb", "7")
             App.Click("ReadConfigBtn")
             Assert.True(App.WaitFor(Function() App.Text("ConfigAccesslb") = "Read OK"))
         End Using
-        Dim States = App.UI(Function() Options.Keys.Select(Function(k) App.MainForm.Controls.Find(k, True)(0)).Select(
-            Function(c) If(TypeOf c Is ComboBox, CStr(CType(c, ComboBox).SelectedIndex), CStr(If(TypeOf c Is CheckBox, CType(c, CheckBox).Checked, CType(c, RadioButton).Checked)))).ToArray())
-        Assert.Equal(New String() {"True", "True", "True", "True", "True", "False", "True", "True", "3", "1"}, States)
+        Assert.Equal(Checks.Values.ToArray(), Checks.Keys.Select(AddressOf App.Checked).ToArray())
+        Assert.Equal(Indexes.Values.ToArray(), Indexes.Keys.Select(AddressOf App.SelectedIndex).ToArray())
     End Sub
 End Class

@@ -1,6 +1,5 @@
 Imports System.Diagnostics
 Imports System.IO.Ports
-Imports System.Threading
 
 ' The unit's end of the serial pair (UNIT_PORT, made by tests/run.sh): played by a test, or by
 ' the stand-in of stubs/Unit.
