@@ -41,7 +41,7 @@ Partial Public Class Main
         ' InputBox returns "" on Cancel, which leaves the value unchanged.
         If NewVal = "" Then Exit Sub
         ' Text with no leading number gives 0 and is stored as 0.
-        CurVal = Val(NewVal)
+        CurVal = Math.Max(Math.Min(Val(NewVal), Integer.MaxValue), Integer.MinValue)
         ' Out-of-range entries are dropped without a message, and the data is not marked modified.
         If CurVal > 127 Or CurVal < -127 Then
             Exit Sub
@@ -71,7 +71,7 @@ Partial Public Class Main
             Exit Sub
         End If
         If NewVal = "" Then Exit Sub
-        CurVal = Val(NewVal)
+        CurVal = Math.Max(Math.Min(Val(NewVal), Integer.MaxValue), Integer.MinValue)
         If CurVal > 127 Or CurVal < -127 Then
             Exit Sub
         End If
@@ -201,7 +201,7 @@ Partial Public Class Main
         End Try
     End Sub
 
-    Private Sub LoadFile(ByVal Filename As String)
+    Private Function LoadFile(ByVal Filename As String) As Boolean
         Try
             Dim Infile As New System.IO.StreamReader(Filename)
             Dim txt As String
@@ -251,10 +251,12 @@ Partial Public Class Main
             If err Then
                 MsgBox(errtxt, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "File Read")
             End If
+            Return Not err
         Catch ex As Exception
             MsgBox("Error reading file: " & ex.Message, MsgBoxStyle.OkOnly Or MsgBoxStyle.Critical, "File Read")
+            Return False
         End Try
-    End Sub
+    End Function
 
     Private Sub pwmIRbt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pwmI4Rbt.Click, pwmI3Rbt.Click, pwmI2Rbt.Click, pwmI1Rbt.Click
         If SelectingSignal Then
@@ -321,7 +323,7 @@ Partial Public Class Main
         SetDataModified(True)
     End Sub
     Private Sub Savecb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Savecb.Click
-        SaveFile.ShowDialog()
+        If SaveFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         If SaveFile.FileName = "" Then Exit Sub
         ' ConfigData must be rebuilt from the controls before WriteFile, or the file holds the
         ' previous values.
@@ -329,9 +331,15 @@ Partial Public Class Main
         WriteFile(SaveFile.FileName)
     End Sub
     Private Sub Loadcb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Loadcb.Click
-        OpenFile.ShowDialog()
+        If OpenFile.ShowDialog() <> DialogResult.OK Then Exit Sub
         If OpenFile.FileName = "" Then Exit Sub
-        LoadFile(OpenFile.FileName)
+        If Not LoadFile(OpenFile.FileName) Then
+            ' A failed load has overwritten part of ConfigBuffer, so nothing stays staged.
+            Applycb.BackColor = Color.DimGray
+            PresetReadyToApply = False
+            Statustb.Text = ""
+            Exit Sub
+        End If
         ' The load is staged in ConfigBuffer only. Nothing changes until Apply is clicked.
         SetPresetReadyToApply()
         Statustb.Text = "Config loaded - click apply to update display"
@@ -395,7 +403,7 @@ Partial Public Class Main
             Exit Sub
         End If
         If NewVal = "" Then Exit Sub
-        CurVal = Val(NewVal)
+        CurVal = Math.Max(Math.Min(Val(NewVal), Integer.MaxValue), Integer.MinValue)
         If CurVal > 127 Or CurVal < -127 Then
             Exit Sub
         End If
@@ -416,7 +424,7 @@ Partial Public Class Main
         ' Unlike the failsafe entries, there is no Hold here. The accepted range is 0..255, and
         ' Val of non-numeric text gives 0.
         If NewVal = "" Then Exit Sub
-        CurVal = Val(NewVal)
+        CurVal = Math.Max(Math.Min(Val(NewVal), Integer.MaxValue), Integer.MinValue)
         If CurVal >= &H100 Or CurVal < 0 Then
             Exit Sub
         End If
@@ -539,6 +547,8 @@ Partial Public Class Main
         PP.CustomEndCap = LC
         ' This is a short vertical stroke ending in a filled 25×25 arrow cap.
         Box.DrawLine(PP, X, startline - 12, X, startline + 2)
+        PP.Dispose()
+        LC.Dispose()
 
     End Sub
 #End Region

@@ -574,7 +574,7 @@ Partial Public Class Main
       If Value <> "" Then
          ' Val returns 0 for text that does not start with a number, so such input is stored as 0.
          ' CType rounds fractions, so "3.7" becomes 4.
-         V = CType(Val(Value), Integer)
+         V = CType(Math.Max(Math.Min(Val(Value), Integer.MaxValue), Integer.MinValue), Integer)
          ' The parameter must fit in one byte. Values outside 0 to 255 are dropped without any
          ' message.
          If (V < 256) And (V >= 0) Then
@@ -597,7 +597,7 @@ Partial Public Class Main
       DefaultV = Str(V)
       Value = InputBox(Prompt, Title, DefaultV)
       If Value <> "" Then
-         V = CType(Val(Value), Integer)
+         V = CType(Math.Max(Math.Min(Val(Value), Integer.MaxValue), Integer.MinValue), Integer)
          ' The same one-byte range applies as for the primary parameters.
          If (V < 256) And (V >= 0) Then
             PutPWMIParam(CType(chan, ChannelType), V)

@@ -108,7 +108,7 @@ Public Class App
                                           Message = MessageText(m)
                                           PressButton(m, "OK")
                                       End Sub)
-                     PressButton(f, If(Name = "Savecb", "Save", "Open"))
+                     PressButton(f, If(Path Is Nothing, "Cancel", If(Name = "Savecb", "Save", "Open")))
                  End Sub)
         Click(Name)
         UI(Sub() Watch.Dispose())

@@ -62,6 +62,9 @@ Public Class PresetTests
         Assert.Equal(&H11, B(166))
         Assert.Equal({0, 1, 2, 0, &H80}, {B(168), B(169), B(170), B(171), B(172)})
         Assert.Equal(B.Take(180).Sum() And 255, B(180))
+        App.Enter("P5FStb", "-6")
+        Assert.Null(App.ChooseFile("Savecb", Nothing))
+        Assert.Equal(&HFB, FileBytes(Path)(108))
     End Sub
 
     <Fact>
@@ -90,6 +93,8 @@ Public Class PresetTests
                      {"P1O1tb", "P1O2tb", "S16O2tb", "pwm1O1tb", "pwm8O2tb", "RCSw1IPMaptb"}.Select(AddressOf App.Text).ToArray())
         Assert.Equal({"255", "1", "63", "-127%", "Hold", "127%"},
                      {"PI1Ptb", "SI16Ptb", "pwmI1Ptb", "P1FStb", "S16FStb", "pwm1FStb"}.Select(AddressOf App.Text).ToArray())
+        Assert.Null(App.ChooseFile("Loadcb", Nothing))
+        Assert.Equal(Color.DimGray, App.BackColor("Applycb"))
     End Sub
 
     <Fact>
@@ -97,8 +102,13 @@ Public Class PresetTests
         Dim B(191) As Integer
         Dim Path As String = NewPath()
         WriteFile(Path, B, 12)
+        Assert.Null(App.ChooseFile("Loadcb", Path))
+        App.Enter("PI1Ptb", "7")
         IO.File.WriteAllLines(Path, IO.File.ReadAllLines(Path).Select(Function(l, i) If(i = 12, l.TrimEnd("*"c), l)))
         Assert.Equal("Invalid data format on input line 13", App.ChooseFile("Loadcb", Path))
+        Assert.Equal({"", Color.DimGray.Name}, {App.Text("Statustb"), App.BackColor("Applycb").Name})
+        App.Click("Applycb")
+        Assert.Equal("7", App.Text("PI1Ptb"))
         WriteFile(Path, B, 5)
         Assert.Equal("Insufficent Config data in input file", App.ChooseFile("Loadcb", Path))
         Path = NewPath()
