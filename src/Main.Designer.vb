@@ -1073,13 +1073,13 @@ Partial Class Main
         Me.P14O2tb.Name = "P14O2tb"
         Me.P14O2tb.Size = New System.Drawing.Size(50, 16)
         Me.P14O2tb.TabIndex = 9
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
-        Me.InitializeComponentPart5()
-        Me.InitializeComponentPart6()
-        Me.InitializeComponentPart7()
-        Me.InitializeComponentPart8()
+        Me.InitializePrimaryOutputs()
+        Me.InitializePrimaryInputs()
+        Me.InitializePwmOptions()
+        Me.InitializePwmChannels()
+        Me.InitializeSecondaryOutputs()
+        Me.InitializeSecondaryInputs()
+        Me.InitializePresetsAndStatus()
     End Sub
 
 End Class

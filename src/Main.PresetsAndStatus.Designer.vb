@@ -5,7 +5,7 @@ Partial Class Main
     'Può essere modificata in Progettazione Windows Form.  
     'Non modificarla mediante l'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart8()
+    Private Sub InitializePresetsAndStatus()
         Me.Panel76.Size = New System.Drawing.Size(498, SecOutIndex)
         Me.Panel76.TabIndex = 5
         '

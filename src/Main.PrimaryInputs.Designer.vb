@@ -2,7 +2,7 @@ Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializePrimaryInputs()
         '
         'PI11Rbt
         '

@@ -5,7 +5,7 @@ Partial Public Class Main
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart6()
+    Private Sub InitializeSecondaryOutputs()
         '
         'S16FStb
         '
