@@ -12,8 +12,8 @@ Partial Public Class Main
         Dim CardConfig1 As Integer
         Dim CardConfig2 As Integer
         Dim tempF As Integer
-        CardConfig1 = ConfigData(1)
-        CardConfig2 = ConfigData(2)
+        CardConfig1 = ConfigData(EEPWMOPConfigOffs)
+        CardConfig2 = ConfigData(EEPWMSpeedConfigOffs)
         ' In byte 1, a clear bit 0 to 3 makes channels 1 to 4 PWM inputs. Only when that bit is
         ' set does the matching bit in byte 2 choose between the 50 and 400 output buttons.
         If (CardConfig1 And &H1) = 0 Then
@@ -67,7 +67,7 @@ Partial Public Class Main
         End If
 
         ' Byte 7 holds one flag per NullO760x box, from bit 0 for box 1 through bit 7 for box 8.
-        CardConfig1 = ConfigData(7)
+        CardConfig1 = ConfigData(EEPWMServoNull760usOffs)
         NullO7601cb.Checked = (CardConfig1 And &H1) <> 0
         NullO7602cb.Checked = (CardConfig1 And &H2) <> 0
         NullO7603cb.Checked = (CardConfig1 And &H4) <> 0
@@ -77,9 +77,9 @@ Partial Public Class Main
         NullO7607cb.Checked = (CardConfig1 And &H40) <> 0
         NullO7608cb.Checked = (CardConfig1 And &H80) <> 0
 
-        CardConfig1 = ConfigData(4)
+        CardConfig1 = ConfigData(EEPrimSecConfigOffs)
         tempF = CardConfig1 And &HF
-        CardConfig2 = ConfigData(6)
+        CardConfig2 = ConfigData(EEMiscConfigOffs)
         ' Bits 0 and 1 of byte 6 are inverted: a clear bit checks the 2048 box.
         ' UpdateConfigFromParams sets them when the box is unchecked.
         PDSM2048cb.Checked = ((CardConfig2 And &H1) = &H0)
@@ -98,7 +98,7 @@ Partial Public Class Main
         End Select
         ' The upper nibble of byte 4 is the secondary selection, which UpdateConfigFromParams
         ' writes as the index times 16.
-        tempF = (ConfigData(4) / 16) And &HF
+        tempF = (ConfigData(EEPrimSecConfigOffs) / 16) And &HF
         Select Case tempF
             Case &H1
                 Secondarycb.SelectedIndex = 1
@@ -122,15 +122,15 @@ Partial Public Class Main
             PutPIParam(Chnl, ConfigData(Chnl + EEPrimParamOffs))
             PutSIParam(Chnl, ConfigData(Chnl + EESecParamOffs))
         Next
-        ' The four PWM input parameters sit at fixed bytes 160 to 163.
+        ' The four PWM input parameters sit at bytes 160 to 163, from EEPWMParamOffs.
         For Chnl As Integer = 0 To 3
-            PutPWMIParam(Chnl, ConfigData(Chnl + 160))
+            PutPWMIParam(Chnl, ConfigData(Chnl + EEPWMParamOffs))
         Next
         ' Primary output selections take two bytes per channel starting at byte 8, so channel 15
         ' uses bytes 38 and 39. Failsafe bytes pass through RawToFS before display.
         For Chnl As Integer = 0 To 15
-            PutPOP1(Chnl, ConfigData(Chnl * 2 + 8))
-            PutPOP2(Chnl, ConfigData(Chnl * 2 + 8 + 1))
+            PutPOP1(Chnl, ConfigData(Chnl * 2 + EEPrimOPMapOffs))
+            PutPOP2(Chnl, ConfigData(Chnl * 2 + EEPrimOPMapOffs + 1))
             PutPFS(Chnl, RawToFS(ConfigData(EEPrimFailsafeOffs + Chnl)))
             PutSOP1(Chnl, ConfigData(Chnl * 2 + EESecOPMapOffs))
             PutSOP2(Chnl, ConfigData(Chnl * 2 + EESecOPMapOffs + 1))
@@ -168,13 +168,12 @@ Partial Public Class Main
         Next
         ' There are only eight PWM outputs, so one byte holds all their enables.
         LastPWMSwEnables = ConfigData(EEPWMSwEnablesOffs)
-        For Chnl As Integer = &H0 To 7
+        For Chnl As Integer = 0 To 7
             PWMSwitchEnables(Chnl) = ((LastPWMSwEnables And (2 ^ Chnl)) <> 0)
             PutPWMSwitchEnabled(Chnl, PWMSwitchEnables(Chnl))
         Next
         RCSwitchIPSel = ConfigData(EESwIPMapOffs)
         PutRCSwIPSource(Channel_1, RCSwitchIPSel)
-        tempF = ConfigData(180)
 
     End Sub
 
@@ -202,7 +201,7 @@ Partial Public Class Main
             tempF = tempF And &HF7
         End If
 
-        ConfigData(1) = tempF
+        ConfigData(EEPWMOPConfigOffs) = tempF
         ' Byte 2 starts at zero, and a set bit means that channel's 400 button is chosen.
         tempF = 0
         If PWMO1400rb.Checked Then
@@ -230,7 +229,7 @@ Partial Public Class Main
             tempF = tempF Or &H80
         End If
 
-        ConfigData(2) = tempF
+        ConfigData(EEPWMSpeedConfigOffs) = tempF
         ' Byte 7 is rebuilt from zero, one bit per NullO760x box.
         tempF = 0
         If NullO7601cb.Checked Then
@@ -257,7 +256,7 @@ Partial Public Class Main
         If NullO7608cb.Checked Then
             tempF = tempF Or &H80
         End If
-        ConfigData(7) = tempF
+        ConfigData(EEPWMServoNull760usOffs) = tempF
         ' Example for byte 4: primary index 1 with secondary index 2 gives 2 * 16 + 1 = 33 (&H21).
         tempF = Primarycb.SelectedIndex
         Select Case tempF
@@ -280,7 +279,7 @@ Partial Public Class Main
                 tempF2 = 3
         End Select
         tempF = tempF2 * 16 + tempF1
-        ConfigData(4) = tempF
+        ConfigData(EEPrimSecConfigOffs) = tempF
         ' Bits here are added rather than Or-ed. The result is the same because each bit is added
         ' at most once, starting from zero.
         tempF = 0
@@ -295,13 +294,13 @@ Partial Public Class Main
             tempF = tempF + 4
         End If
 
-        ConfigData(6) = tempF
+        ConfigData(EEMiscConfigOffs) = tempF
         For Chnl As Integer = 0 To 15
             ConfigData(Chnl + EEPrimParamOffs) = PrimaryParam(Chnl)
             ConfigData(Chnl + EESecParamOffs) = SecondaryParam(Chnl)
         Next
         For Chnl As Integer = 0 To 3
-            ConfigData(Chnl + 160) = PwmParam(Chnl)
+            ConfigData(Chnl + EEPWMParamOffs) = PwmParam(Chnl)
         Next
         Dim TmpI1 As Integer
         Dim TmpI2 As Integer
@@ -310,8 +309,8 @@ Partial Public Class Main
         ' The output map uses two bytes per channel from byte 8, matching the reader. Failsafe
         ' values are stored as held, without conversion.
         For Chnl As Integer = 0 To 15
-            ConfigData(Chnl * 2 + 8) = PrimaryOPSel1(Chnl)
-            ConfigData(Chnl * 2 + 8 + 1) = PrimaryOPSel2(Chnl)
+            ConfigData(Chnl * 2 + EEPrimOPMapOffs) = PrimaryOPSel1(Chnl)
+            ConfigData(Chnl * 2 + EEPrimOPMapOffs + 1) = PrimaryOPSel2(Chnl)
             ConfigData(Chnl + EEPrimFailsafeOffs) = PrimaryOPFS(Chnl)
             ConfigData(Chnl * 2 + EESecOPMapOffs) = SecondaryOPSel1(Chnl)
             ConfigData(Chnl * 2 + EESecOPMapOffs + 1) = SecondaryOPSel2(Chnl)
@@ -350,10 +349,10 @@ Partial Public Class Main
         ' byte 0 is not written here. For example, bytes summing to 4660 (&H1234) store &H34.
         ' Masking at every step keeps the running total within 0 to 255.
         TmpI1 = 0
-        For TmpI2 = 0 To 179
+        For TmpI2 = 0 To EESize - 1
             TmpI1 = (TmpI1 + ConfigData(TmpI2)) And &HFF
         Next
-        ConfigData(180) = TmpI1
+        ConfigData(EEChecksumOffs) = TmpI1
     End Sub
 
     ''' <summary>

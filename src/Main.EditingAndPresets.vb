@@ -88,7 +88,7 @@ Partial Public Class Main
             Ch = Val(Mid(sender.Name, 3)) - 1
             ' The source code is group plus channel. PI buttons use &H00, SI use &H10, pwmI use
             ' &H20, their non-R twins use &H80, &H90 and &HA0, and the failsafe button uses &H30.
-            ButtonSignalSource = Ch + &H0
+            ButtonSignalSource = Ch + PrimInRawms4
             UpdateSelectingSourceFromButton()
         End If
 
@@ -101,7 +101,7 @@ Partial Public Class Main
         Dim Ch As Integer
         Ch = Val(Mid(sender.Name, 3)) - 1
         ' For example, PI16bt gives 15 + &H80 = &H8F.
-        ButtonSignalSource = Ch + &H80
+        ButtonSignalSource = Ch + PrimInms4
         UpdateSelectingSourceFromButton()
     End Sub
 
@@ -110,7 +110,7 @@ Partial Public Class Main
             ButtonSelectClicked = True
             Dim ch As Integer
             ch = Val(Mid(sender.Name, 3)) - 1
-            ButtonSignalSource = ch + &H10
+            ButtonSignalSource = ch + SecInRawms4
             UpdateSelectingSourceFromButton()
         End If
 
@@ -120,7 +120,7 @@ Partial Public Class Main
         ButtonSelectClicked = True
         Dim Ch As Integer
         Ch = Val(Mid(sender.Name, 3)) - 1
-        ButtonSignalSource = Ch + &H90
+        ButtonSignalSource = Ch + SecInms4
         UpdateSelectingSourceFromButton()
     End Sub
 
@@ -136,26 +136,26 @@ Partial Public Class Main
         ' first, so that a status message the group sets stays on the status line.
         SetSelectingSignal(False)
         Select Case source
-            Case &H0
+            Case PrimOut1ms4
                 PutPOP1(Channel, ButtonSignalSource)
                 SetDataModified(True)
-            Case &H10
+            Case PrimOut2ms4
                 PutPOP2(Channel, ButtonSignalSource)
                 SetDataModified(True)
-            Case &H40
+            Case SecOut1ms4
                 PutSOP1(Channel, ButtonSignalSource)
                 SetDataModified(True)
-            Case &H50
+            Case SecOut2ms4
                 PutSOP2(Channel, ButtonSignalSource)
                 SetDataModified(True)
-            Case &H80
+            Case PWMOut1ms4
                 PutPwmOP1(Channel, ButtonSignalSource)
                 SetDataModified(True)
-            Case &H90
+            Case PWMOut2ms4
                 PutPwmOP2(Channel, ButtonSignalSource)
                 SetDataModified(True)
             ' A group not listed here changes nothing, but selection mode has still ended.
-            Case &HF0
+            Case Switchms4
                 PutRCSwIPSource(Channel, ButtonSignalSource)
                 SetDataModified(True)
         End Select
@@ -263,7 +263,7 @@ Partial Public Class Main
             ButtonSelectClicked = True
             Dim ch As Integer
             ch = Val(Mid(sender.Name, 5)) - 1
-            ButtonSignalSource = ch + &H20
+            ButtonSignalSource = ch + PWMInRawms4
             UpdateSelectingSourceFromButton()
             PutStatusMsg("Output source signal changed.")
         End If
@@ -274,7 +274,7 @@ Partial Public Class Main
             ButtonSelectClicked = True
             Dim ch As Integer
             ch = Val(Mid(sender.Name, 5)) - 1
-            ButtonSignalSource = ch + &HA0
+            ButtonSignalSource = ch + PWMInms4
             UpdateSelectingSourceFromButton()
         End If
     End Sub

@@ -327,7 +327,7 @@ Partial Public Class Main
 
         ' --- put the input valid flags ---
 
-        Dint = Message(2) + 256 * Message(3)
+        Dint = Message(PrimValiditiesIndex) + 256 * Message(PrimValiditiesIndex + 1)
 
         ' Message bytes 2 and 3 make a 16-bit mask, with bit x holding the primary validity of
         ' channel x. Bars are only repainted when a flag changes.
@@ -340,7 +340,7 @@ Partial Public Class Main
             End If
         Next
 
-        Dint = Message(4) + 256 * Message(5)
+        Dint = Message(SecValiditiesIndex) + 256 * Message(SecValiditiesIndex + 1)
 
         For x = 0 To (NumServos - 1)
             SecondaryInputValid(x) = BooleanFromBIT(Dint, x)
@@ -352,7 +352,7 @@ Partial Public Class Main
         Next
 
         ' PWM input validity fits in one byte, one bit per input.
-        Dint = Message(6)
+        Dint = Message(PWMValiditiesIndex)
         For x = 0 To (NumPWMIChannels - 1)
             PWMInputValid(x) = BooleanFromBIT(Dint, x)
             If LastPWMInputValid(x) <> PWMInputValid(x) Then
@@ -369,7 +369,7 @@ Partial Public Class Main
 
 
         ' --- update in failsafe flags ---
-        Dint = Message(8)
+        Dint = Message(InputFailsafeIndex)
 
         ' Bit 0 flags primary failsafe and bit 1 flags secondary failsafe. Each is one flag for
         ' the whole side, not per channel.
@@ -382,15 +382,15 @@ Partial Public Class Main
         Next
 
         'Primary in
-        ch = CType(Message(9), GlobalDefs.ChannelType)
+        ch = CType(Message(ChannelIndex), GlobalDefs.ChannelType)
 
         ' status of all output signals
         '(b4-7)=output1/5 status, (b0-3)= out2/6 etc
 
         Dint = Message(OPSignalStatusIndex)
 
-        ' Each message carries values for just the one channel named in Message(9). The validity
-        ' and failsafe flags above cover every channel.
+        ' Each message carries values for just the one channel named in Message(ChannelIndex). The
+        ' validity and failsafe flags above cover every channel.
         PrimaryIn(ch) = RawToPerc(Message(PrimInIndex), Message(PrimInPerCentIndex))
         PrimaryInProcessed(ch) = RawToPerc(Message(PrimInProcIndex), Message(PrimInProcPerCentIndex))
         PrimaryOut(ch) = RawToPerc(Message(PrimOutIndex), Message(PrimOutPerCentIndex))

@@ -462,7 +462,7 @@ Partial Public Class Main
    Public Sub PutConfigMemMsg(ByVal Message() As Integer)
       Dim i As Integer
       Dim Error1 As Boolean
-      For i = 0 To 180
+      For i = 0 To EEChecksumOffs
          ' Data starts at element 2, the same offset WriteConfig writes it at. Message needs at
          ' least 183 elements, and 181 values are copied.
          ConfigData(i) = Message(i + 2)
@@ -535,7 +535,7 @@ Partial Public Class Main
       ' The checksum is the sum of the length, the command and all 181 data values, kept to 8
       ' bits. For example, with every data value zero it is (184 + 97) And 255 = 25.
       Checksum = 184 + CommsMsg(1)
-      For i = 0 To 180
+      For i = 0 To EEChecksumOffs
          CommsMsg(i + 2) = CByte(ConfigData(i) And 255)
          Checksum += ConfigData(i)
          ' Masking on every pass gives the same result as masking once at the end. It also makes
@@ -630,31 +630,31 @@ Partial Public Class Main
       ' from position 4, so 3, and the code is 130. The handlers use block bases 0, 16, 64, 80,
       ' 128, 144 and 240, and each base is followed by its own run of channels, so the bases must
       ' stay apart. The code is set whether the toggle turned selection on or off.
-      SelectingSignalSource = CInt(128 + (Val(Mid(sender.Name, 4)) - 1))
+      SelectingSignalSource = CInt(PWMOut1ms4 + (Val(Mid(sender.Name, 4)) - 1))
    End Sub
 
    Private Sub PwmO2tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pwm1O2tb.Click, pwm2O2tb.Click, pwm3O2tb.Click, pwm4O2tb.Click, pwm5O2tb.Click, pwm6O2tb.Click, pwm7O2tb.Click, pwm8O2tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' "pwm8O2tb" gives 144 + 7 = 151, the top of this block.
-      SelectingSignalSource = CInt(144 + (Val(Mid(sender.Name, 4)) - 1))
+      SelectingSignalSource = CInt(PWMOut2ms4 + (Val(Mid(sender.Name, 4)) - 1))
    End Sub
 
    Private Sub PO1tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P1O1tb.Click, P2O1tb.Click, P3O1tb.Click, P4O1tb.Click, P5O1tb.Click, P6O1tb.Click, P7O1tb.Click, P8O1tb.Click, P9O1tb.Click, P10O1tb.Click, P11O1tb.Click, P12O1tb.Click, P13O1tb.Click, P14O1tb.Click, P15O1tb.Click, P16O1tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' "P12O1tb" gives "12O1tb" from position 2, so 12, and source 11.
-      SelectingSignalSource = CInt(0 + Val(Mid(sender.Name, 2)) - 1)
+      SelectingSignalSource = CInt(PrimOut1ms4 + Val(Mid(sender.Name, 2)) - 1)
    End Sub
 
    Private Sub PO2tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P1O2tb.Click, P2O2tb.Click, P3O2tb.Click, P4O2tb.Click, P5O2tb.Click, P6O2tb.Click, P7O2tb.Click, P8O2tb.Click, P9O2tb.Click, P10O2tb.Click, P11O2tb.Click, P12O2tb.Click, P13O2tb.Click, P14O2tb.Click, P15O2tb.Click, P16O2tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' The P..O2 boxes use codes 16 to 31, directly above the P..O1 codes 0 to 15.
-      SelectingSignalSource = CInt(16 + Val(Mid(sender.Name, 2)) - 1)
+      SelectingSignalSource = CInt(PrimOut2ms4 + Val(Mid(sender.Name, 2)) - 1)
    End Sub
 
    Private Sub SO1tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles S1O1tb.Click, S2O1tb.Click, S3O1tb.Click, S4O1tb.Click, S5O1tb.Click, S6O1tb.Click, S7O1tb.Click, S8O1tb.Click, S9O1tb.Click, S10O1tb.Click, S11O1tb.Click, S12O1tb.Click, S13O1tb.Click, S14O1tb.Click, S15O1tb.Click, S16O1tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' The S..O1 boxes use codes 64 to 79. For example, "S5O1tb" gives 68.
-      SelectingSignalSource = CInt(64 + (Val(Mid(sender.Name, 2)) - 1))
+      SelectingSignalSource = CInt(SecOut1ms4 + (Val(Mid(sender.Name, 2)) - 1))
 
       Statustb.Text = "Select the signal you want to use as the source"
    End Sub
@@ -662,14 +662,14 @@ Partial Public Class Main
    Private Sub SO2tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles S1O2tb.Click, S2O2tb.Click, S3O2tb.Click, S4O2tb.Click, S5O2tb.Click, S6O2tb.Click, S7O2tb.Click, S8O2tb.Click, S9O2tb.Click, S10O2tb.Click, S11O2tb.Click, S12O2tb.Click, S13O2tb.Click, S14O2tb.Click, S15O2tb.Click, S16O2tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' The S..O2 boxes use codes 80 to 95.
-      SelectingSignalSource = CInt(80 + (Val(Mid(sender.Name, 2)) - 1))
+      SelectingSignalSource = CInt(SecOut2ms4 + (Val(Mid(sender.Name, 2)) - 1))
    End Sub
 
    Private Sub RCSwIPMaptb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RCSw1IPMaptb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' "RCSw1IPMaptb" gives "1IPMaptb", so 1. Only this one control is wired, so the code is
       ' always 240.
-      SelectingSignalSource = CInt(240 + (Val(Mid(sender.Name, 5)) - 1))
+      SelectingSignalSource = CInt(Switchms4 + (Val(Mid(sender.Name, 5)) - 1))
    End Sub
 
 End Class
