@@ -140,9 +140,7 @@ Partial Public Class Main
         Dim Channel As Integer
         Dim r As String
 
-        ' The "/" operator gives a Double, so CInt is needed to bring the divided value back to an
-        ' Integer for the Select Case.
-        Source = CInt((OPDrive And Switchms4) / &H10)
+        Source = (OPDrive And Switchms4) / &H10
         ' A low nibble of 0 to 15 gives channels 1 to 16, so a drive code can name any of the
         ' sixteen inputs but never a seventeenth.
         Channel = (OPDrive And &HF) + 1

@@ -440,7 +440,7 @@ Partial Public Class Main
             ElseIf PWMInputValid(x) = False Then
                 Colr = Color.Red
             End If
-            UpdatePWMInColour(CType(x, GlobalDefs.ChannelType), Colr)
+            UpdatePWMInColour(x, Colr)
         Next
 
         'PWM in

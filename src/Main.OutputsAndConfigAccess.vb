@@ -561,7 +561,7 @@ Partial Public Class Main
       ' The channel number is taken from the control name after a two-letter prefix, and Val stops
       ' at the first non-digit. "PI1Ptb" gives "1Ptb", so 1 and chan 0; "PI16Ptb" gives chan 15.
       ' Renaming the controls or changing the prefix length breaks this.
-      chan = CType(Val(Mid(sender.Name, 3)) - 1, Integer)
+      chan = Val(Mid(sender.Name, 3)) - 1
       Dim V As Integer
       Dim Prompt As String = "Enter new processing parameter for Primary Input channel #" + Str(chan + 1)
       Dim Title As String = "Primary input channel parameter entry"
@@ -573,12 +573,12 @@ Partial Public Class Main
       ' InputBox returns an empty string on Cancel, so cancelling leaves the parameter unchanged.
       If Value <> "" Then
          ' Val returns 0 for text that does not start with a number, so such input is stored as 0.
-         ' CType rounds fractions, so "3.7" becomes 4.
-         V = CType(Math.Max(Math.Min(Val(Value), Integer.MaxValue), Integer.MinValue), Integer)
+         ' The conversion to Integer rounds fractions, so "3.7" becomes 4.
+         V = Math.Max(Math.Min(Val(Value), Integer.MaxValue), Integer.MinValue)
          ' The parameter must fit in one byte. Values outside 0 to 255 are dropped without any
          ' message.
          If (V < 256) And (V >= 0) Then
-            PutPIParam(CType(chan, ChannelType), V)
+            PutPIParam(chan, V)
             SetDataModified(True)
          End If
       End If
@@ -587,7 +587,7 @@ Partial Public Class Main
    Private Sub PWMPtb_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pwmI4Ptb.Click, pwmI3Ptb.Click, pwmI2Ptb.Click, pwmI1Ptb.Click
       Dim chan As Integer
       ' The prefix here is four characters long: "pwmI3Ptb" gives "3Ptb", so chan 2.
-      chan = CType(Val(Mid(sender.Name, 5)) - 1, Integer)
+      chan = Val(Mid(sender.Name, 5)) - 1
       Dim V As Integer
       Dim Prompt As String = "Enter new processing parameter for PWM channel #" + Str(chan + 1)
       Dim Title As String = "PWM input channel parameter entry"
@@ -597,19 +597,18 @@ Partial Public Class Main
       DefaultV = Str(V)
       Value = InputBox(Prompt, Title, DefaultV)
       If Value <> "" Then
-         V = CType(Math.Max(Math.Min(Val(Value), Integer.MaxValue), Integer.MinValue), Integer)
+         V = Math.Max(Math.Min(Val(Value), Integer.MaxValue), Integer.MinValue)
          ' The same one-byte range applies as for the primary parameters.
          If (V < 256) And (V >= 0) Then
-            PutPWMIParam(CType(chan, ChannelType), V)
+            PutPWMIParam(chan, V)
             SetDataModified(True)
          End If
       End If
    End Sub
 
    Private Sub PutPIParam(ByVal Index As ChannelType, ByVal Value As Integer)
-      ' Index is a ChannelType but is used directly as the array index. The click handlers cast a
-      ' zero-based channel number to ChannelType, so the same value picks both the array slot and
-      ' the display box.
+      ' Index is a ChannelType but is used directly as the array index. The click handlers pass a
+      ' zero-based channel number, so the same value picks both the array slot and the display box.
       PrimaryParam(Index) = Value
       PutPParam(Index, Str(Value))
    End Sub
@@ -630,31 +629,31 @@ Partial Public Class Main
       ' from position 4, so 3, and the code is 130. The handlers use block bases 0, 16, 64, 80,
       ' 128, 144 and 240, and each base is followed by its own run of channels, so the bases must
       ' stay apart. The code is set whether the toggle turned selection on or off.
-      SelectingSignalSource = CInt(PWMOut1ms4 + (Val(Mid(sender.Name, 4)) - 1))
+      SelectingSignalSource = PWMOut1ms4 + (Val(Mid(sender.Name, 4)) - 1)
    End Sub
 
    Private Sub PwmO2tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles pwm1O2tb.Click, pwm2O2tb.Click, pwm3O2tb.Click, pwm4O2tb.Click, pwm5O2tb.Click, pwm6O2tb.Click, pwm7O2tb.Click, pwm8O2tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' "pwm8O2tb" gives 144 + 7 = 151, the top of this block.
-      SelectingSignalSource = CInt(PWMOut2ms4 + (Val(Mid(sender.Name, 4)) - 1))
+      SelectingSignalSource = PWMOut2ms4 + (Val(Mid(sender.Name, 4)) - 1)
    End Sub
 
    Private Sub PO1tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P1O1tb.Click, P2O1tb.Click, P3O1tb.Click, P4O1tb.Click, P5O1tb.Click, P6O1tb.Click, P7O1tb.Click, P8O1tb.Click, P9O1tb.Click, P10O1tb.Click, P11O1tb.Click, P12O1tb.Click, P13O1tb.Click, P14O1tb.Click, P15O1tb.Click, P16O1tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' "P12O1tb" gives "12O1tb" from position 2, so 12, and source 11.
-      SelectingSignalSource = CInt(PrimOut1ms4 + Val(Mid(sender.Name, 2)) - 1)
+      SelectingSignalSource = PrimOut1ms4 + Val(Mid(sender.Name, 2)) - 1
    End Sub
 
    Private Sub PO2tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles P1O2tb.Click, P2O2tb.Click, P3O2tb.Click, P4O2tb.Click, P5O2tb.Click, P6O2tb.Click, P7O2tb.Click, P8O2tb.Click, P9O2tb.Click, P10O2tb.Click, P11O2tb.Click, P12O2tb.Click, P13O2tb.Click, P14O2tb.Click, P15O2tb.Click, P16O2tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' The P..O2 boxes use codes 16 to 31, directly above the P..O1 codes 0 to 15.
-      SelectingSignalSource = CInt(PrimOut2ms4 + Val(Mid(sender.Name, 2)) - 1)
+      SelectingSignalSource = PrimOut2ms4 + Val(Mid(sender.Name, 2)) - 1
    End Sub
 
    Private Sub SO1tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles S1O1tb.Click, S2O1tb.Click, S3O1tb.Click, S4O1tb.Click, S5O1tb.Click, S6O1tb.Click, S7O1tb.Click, S8O1tb.Click, S9O1tb.Click, S10O1tb.Click, S11O1tb.Click, S12O1tb.Click, S13O1tb.Click, S14O1tb.Click, S15O1tb.Click, S16O1tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' The S..O1 boxes use codes 64 to 79. For example, "S5O1tb" gives 68.
-      SelectingSignalSource = CInt(SecOut1ms4 + (Val(Mid(sender.Name, 2)) - 1))
+      SelectingSignalSource = SecOut1ms4 + (Val(Mid(sender.Name, 2)) - 1)
 
       Statustb.Text = "Select the signal you want to use as the source"
    End Sub
@@ -662,14 +661,14 @@ Partial Public Class Main
    Private Sub SO2tb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles S1O2tb.Click, S2O2tb.Click, S3O2tb.Click, S4O2tb.Click, S5O2tb.Click, S6O2tb.Click, S7O2tb.Click, S8O2tb.Click, S9O2tb.Click, S10O2tb.Click, S11O2tb.Click, S12O2tb.Click, S13O2tb.Click, S14O2tb.Click, S15O2tb.Click, S16O2tb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' The S..O2 boxes use codes 80 to 95.
-      SelectingSignalSource = CInt(SecOut2ms4 + (Val(Mid(sender.Name, 2)) - 1))
+      SelectingSignalSource = SecOut2ms4 + (Val(Mid(sender.Name, 2)) - 1)
    End Sub
 
    Private Sub RCSwIPMaptb_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RCSw1IPMaptb.Click
       SetSelectingSignal(Not SelectingSignal)
       ' "RCSw1IPMaptb" gives "1IPMaptb", so 1. Only this one control is wired, so the code is
       ' always 240.
-      SelectingSignalSource = CInt(Switchms4 + (Val(Mid(sender.Name, 5)) - 1))
+      SelectingSignalSource = Switchms4 + (Val(Mid(sender.Name, 5)) - 1)
    End Sub
 
 End Class
