@@ -269,7 +269,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub pwmI1bt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pwmI4bt.Click, pwmI3bt.Click, pwmI2bt.Click, pwmI1bt.Click
+    Private Sub pwmIbt_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pwmI4bt.Click, pwmI3bt.Click, pwmI2bt.Click, pwmI1bt.Click
         If SelectingSignal Then
             ButtonSelectClicked = True
             Dim ch As Integer
@@ -432,7 +432,7 @@ Partial Public Class Main
         SetDataModified(True)
     End Sub
 
-    Private Sub Pwm1Swcb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pwm6Swcb.CheckedChanged, Pwm5Swcb.CheckedChanged, Pwm4Swcb.CheckedChanged, Pwm3Swcb.CheckedChanged, Pwm2Swcb.CheckedChanged, Pwm1Swcb.CheckedChanged, Pwm8Swcb.CheckedChanged, Pwm7Swcb.CheckedChanged
+    Private Sub PwmSwcb_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Pwm6Swcb.CheckedChanged, Pwm5Swcb.CheckedChanged, Pwm4Swcb.CheckedChanged, Pwm3Swcb.CheckedChanged, Pwm2Swcb.CheckedChanged, Pwm1Swcb.CheckedChanged, Pwm8Swcb.CheckedChanged, Pwm7Swcb.CheckedChanged
         SetDataModified(True)
     End Sub
 

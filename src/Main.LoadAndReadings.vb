@@ -37,8 +37,8 @@ Partial Public Class Main
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim x As GlobalDefs.ChannelType  'channel number
-        Dim Piby As System.Windows.Forms.PictureBox
-        Dim Ipbtt As String
+        Dim Bar As System.Windows.Forms.PictureBox
+        Dim TipText As String
 
         ' CommsLink is shown and hidden at once, so it is created without appearing.
         CommsLink.Show()
@@ -66,23 +66,23 @@ Partial Public Class Main
             LastPrimaryOut(x) = -999
             LastSecondaryOut(x) = -999
 
-            Piby = New PictureBox()
+            Bar = New PictureBox()
             ' Bars belong to the form, not the group boxes. That is why their positions add the
             ' group box and panel offsets, and why BringToFront is needed to draw them on top.
-            Piby.Parent = Me
-            PIndicatorBar.Add(Piby)
+            Bar.Parent = Me
+            PIndicatorBar.Add(Bar)
             ' Indexing by x after Add only matches the channel if every bar list starts empty.
             PIndicatorBar(x).Name = CStr(x)
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            PPIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            PPIndicatorBar.Add(Bar)
             PPIndicatorBar(x).Name = CStr(x)
 
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            POIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            POIndicatorBar.Add(Bar)
             POIndicatorBar(x).Name = CStr(x)
 
             With P1pn
@@ -117,19 +117,19 @@ Partial Public Class Main
             AddHandler PPIndicatorBar(x).Paint, AddressOf PaintPPpb
             AddHandler POIndicatorBar(x).Paint, AddressOf PaintPOpb
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            SIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            SIndicatorBar.Add(Bar)
             SIndicatorBar(x).Name = CStr(x)
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            SPIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            SPIndicatorBar.Add(Bar)
             SPIndicatorBar(x).Name = CStr(x)
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            SOIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            SOIndicatorBar.Add(Bar)
             SOIndicatorBar(x).Name = CStr(x)
 
             With S1pn
@@ -187,14 +187,14 @@ Partial Public Class Main
         'PWM inputs (only 4)
         For x = GlobalDefs.ChannelType.Channel_1 To GlobalDefs.ChannelType.Channel_4   ' (0-3)
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            PWMIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            PWMIndicatorBar.Add(Bar)
             PWMIndicatorBar(x).Name = CStr(x)
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            PWMPIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            PWMPIndicatorBar.Add(Bar)
             PWMPIndicatorBar(x).Name = CStr(x)
 
             With pwm1pn
@@ -224,9 +224,9 @@ Partial Public Class Main
         'PWM outputs (8)
         For x = GlobalDefs.ChannelType.Channel_1 To GlobalDefs.ChannelType.Channel_8   ' (0-7)
 
-            Piby = New PictureBox()
-            Piby.Parent = Me
-            PWMOIndicatorBar.Add(Piby)
+            Bar = New PictureBox()
+            Bar.Parent = Me
+            PWMOIndicatorBar.Add(Bar)
             PWMOIndicatorBar(x).Name = CStr(x)
 
 
@@ -261,53 +261,53 @@ Partial Public Class Main
         SetDataModified(False)
 
         ' ToolTips
-        Ipbtt = "When checked, output will switch to the 2nd source when the RC switch is on."
-        ToolTips.SetToolTip(PO1Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO2Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO3Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO4Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO5Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO6Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO7Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO8Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO9Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO10Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO11Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO12Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO13Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO14Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO15Swcb, Ipbtt)
-        ToolTips.SetToolTip(PO16Swcb, Ipbtt)
+        TipText = "When checked, output will switch to the 2nd source when the RC switch is on."
+        ToolTips.SetToolTip(PO1Swcb, TipText)
+        ToolTips.SetToolTip(PO2Swcb, TipText)
+        ToolTips.SetToolTip(PO3Swcb, TipText)
+        ToolTips.SetToolTip(PO4Swcb, TipText)
+        ToolTips.SetToolTip(PO5Swcb, TipText)
+        ToolTips.SetToolTip(PO6Swcb, TipText)
+        ToolTips.SetToolTip(PO7Swcb, TipText)
+        ToolTips.SetToolTip(PO8Swcb, TipText)
+        ToolTips.SetToolTip(PO9Swcb, TipText)
+        ToolTips.SetToolTip(PO10Swcb, TipText)
+        ToolTips.SetToolTip(PO11Swcb, TipText)
+        ToolTips.SetToolTip(PO12Swcb, TipText)
+        ToolTips.SetToolTip(PO13Swcb, TipText)
+        ToolTips.SetToolTip(PO14Swcb, TipText)
+        ToolTips.SetToolTip(PO15Swcb, TipText)
+        ToolTips.SetToolTip(PO16Swcb, TipText)
 
         ToolTips.SetToolTip(RCSw1IPMaptb, "Select the input for the RC switch channel. <50%=OFF, >50%=ON.")
 
-        Ipbtt = "The input signal to be used. 'P:'=Primary channel, 'S:'=Secondary, 'R:'=RC(PWM), '-P' suffix='processed input'"
-        ToolTips.SetToolTip(P1O1tb, Ipbtt)
+        TipText = "The input signal to be used. 'P:'=Primary channel, 'S:'=Secondary, 'R:'=RC(PWM), '-P' suffix='processed input'"
+        ToolTips.SetToolTip(P1O1tb, TipText)
 
-        Ipbtt = "Processing parameter : 0..63 = slew rate limit (0=fast, 63 = slow)"
-        ToolTips.SetToolTip(PI1Ptb, Ipbtt)
+        TipText = "Processing parameter : 0..63 = slew rate limit (0=fast, 63 = slow)"
+        ToolTips.SetToolTip(PI1Ptb, TipText)
 
         ToolTips.SetToolTip(FSbt, "Selects the channel Failsafe% to be used as the output")
 
-        Ipbtt = "Check for a 760us centre-pulse servo output (eg. BLS251,BLS256,S9251,S9256)"
-        ToolTips.SetToolTip(NullO7601cb, Ipbtt)
-        ToolTips.SetToolTip(NullO7602cb, Ipbtt)
-        ToolTips.SetToolTip(NullO7603cb, Ipbtt)
-        ToolTips.SetToolTip(NullO7604cb, Ipbtt)
-        ToolTips.SetToolTip(NullO7605cb, Ipbtt)
-        ToolTips.SetToolTip(NullO7606cb, Ipbtt)
+        TipText = "Check for a 760us centre-pulse servo output (eg. BLS251,BLS256,S9251,S9256)"
+        ToolTips.SetToolTip(NullO7601cb, TipText)
+        ToolTips.SetToolTip(NullO7602cb, TipText)
+        ToolTips.SetToolTip(NullO7603cb, TipText)
+        ToolTips.SetToolTip(NullO7604cb, TipText)
+        ToolTips.SetToolTip(NullO7605cb, TipText)
+        ToolTips.SetToolTip(NullO7606cb, TipText)
 
-        Ipbtt = "Check when a DSM2-2048 Satellite Rx is connected to the Primary Spektrum port. Uncheck for DSM-1024."
-        ToolTips.SetToolTip(PDSM2048cb, Ipbtt)
+        TipText = "Check when a DSM2-2048 Satellite Rx is connected to the Primary Spektrum port. Uncheck for DSM-1024."
+        ToolTips.SetToolTip(PDSM2048cb, TipText)
 
-        Ipbtt = "Check when a DSM2-2048 Satellite Rx is connected to the Secondary Spektrum port. Uncheck for DSM-1024."
-        ToolTips.SetToolTip(SDSM2048cb, Ipbtt)
+        TipText = "Check when a DSM2-2048 Satellite Rx is connected to the Secondary Spektrum port. Uncheck for DSM-1024."
+        ToolTips.SetToolTip(SDSM2048cb, TipText)
 
         ' Servos 7 and 8 share one speed setting, so both rate buttons for servo 8 get this
         ' tooltip.
-        Ipbtt = "The speed setting for Servo 8 is shared with servo 7 (25Hz or 200Hz)."
-        ToolTips.SetToolTip(PWMO850rb, Ipbtt)
-        ToolTips.SetToolTip(PWMO8400rb, Ipbtt)
+        TipText = "The speed setting for Servo 8 is shared with servo 7 (25Hz or 200Hz)."
+        ToolTips.SetToolTip(PWMO850rb, TipText)
+        ToolTips.SetToolTip(PWMO8400rb, TipText)
 
         ' The init box stays up until every bar and default has been created.
         InitBox.Visible = False
