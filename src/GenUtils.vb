@@ -1,6 +1,3 @@
-Imports System.Math
-
-
 Module GenUtils
     Public Function BooleanToInt(ByVal DataIn As Boolean) As Integer
         If DataIn = True Then

@@ -1,5 +1,3 @@
-Imports System.IO.Ports
-Imports System.Drawing.Color
 Imports WindowsApplication1.GlobalDefs.ChannelType
 Partial Public Class Main
     Inherits System.Windows.Forms.Form

@@ -1,6 +1,3 @@
-Imports System.IO.Ports
-Imports System.Security.Permissions
-
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 

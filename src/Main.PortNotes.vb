@@ -1,8 +1,3 @@
-Imports System.IO.Ports
-Imports System.Threading
-
-Imports Microsoft.Win32
-
 Partial Public Class Main
     Inherits System.Windows.Forms.Form
 
